@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class DataTimeTests
     Public Sub New()
         Clear()

@@ -1,5 +1,3 @@
-Imports Xunit
-
 ' The tests share one database: none runs beside another.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -9,20 +7,19 @@ Friend Module Database
 
     ''' <summary>Empties the tables that the reports read.</summary>
     Sub Clear()
-        Using connection As New Npgsql.NpgsqlConnection(ConnectionString)
-            connection.Open()
-            Using command As New Npgsql.NpgsqlCommand("DELETE FROM punches; DELETE FROM persons; DELETE FROM machines; DELETE FROM plans", connection)
-                command.ExecuteNonQuery()
-            End Using
-        End Using
+        Execute("DELETE FROM punches; DELETE FROM persons; DELETE FROM machines; DELETE FROM plans")
     End Sub
 
     ''' <summary>Inserts one row, its values in the table's column order.</summary>
     Sub Insert(ByVal table As String, ByVal ParamArray values As Object())
+        Dim names = Enumerable.Range(0, values.Length).Select(Function(i) "@p" & i)
+        Execute("INSERT INTO " & table & " VALUES (" & String.Join(", ", names) & ")", values)
+    End Sub
+
+    Private Sub Execute(ByVal sql As String, ByVal ParamArray values As Object())
         Using connection As New Npgsql.NpgsqlConnection(ConnectionString)
             connection.Open()
-            Dim names = Enumerable.Range(0, values.Length).Select(Function(i) "@p" & i)
-            Using command As New Npgsql.NpgsqlCommand("INSERT INTO " & table & " VALUES (" & String.Join(", ", names) & ")", connection)
+            Using command As New Npgsql.NpgsqlCommand(sql, connection)
                 For i = 0 To values.Length - 1
                     command.Parameters.AddWithValue("p" & i, If(values(i), DBNull.Value))
                 Next
@@ -32,8 +29,8 @@ Friend Module Database
     End Sub
 
     ''' <summary>A person of unit levels cmb1 and cmb6, named after the code in Thai and English.</summary>
-    Sub AddPerson(ByVal code As String, ByVal cmb1 As String, Optional ByVal cmb6 As String = "C6")
-        Insert("persons", code, "K" & code, "ชื่อ" & code, "สกุล", "Name" & code, "Last", cmb1, "C2", "C3", "C4", "C5", cmb6, "Staff")
+    Sub AddPerson(ByVal code As String, ByVal cmb1 As String, Optional ByVal cmb6 As String = "C6", Optional ByVal position As String = "Staff")
+        Insert("persons", code, "K" & code, "ชื่อ" & code, "สกุล", "Name" & code, "Last", cmb1, "C2", "C3", "C4", "C5", cmb6, position)
     End Sub
 
     Sub AddPunch(ByVal code As String, ByVal time As String, Optional ByVal verifyMode As String = "1")

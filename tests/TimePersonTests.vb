@@ -1,5 +1,3 @@
-Imports Xunit
-
 Public Class TimePersonTests
     Public Sub New()
         Clear()

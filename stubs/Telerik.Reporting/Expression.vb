@@ -3,8 +3,6 @@
 ' is literal text; after "=": Fields.Name, '...' and "..." strings, numbers, + (joins text when
 ' either side is text, else adds), -, CInt(x), Sum(x) over the rows in scope, Now(), PageNumber,
 ' PageCount, x.ToString('format') and parentheses. Anything else is an error.
-Imports System.Globalization
-
 Namespace Telerik.Reporting.Processing
 
     ''' <summary>What an expression is evaluated against: the rows in scope, the first of them

@@ -1,7 +1,5 @@
 ' Stand-in for Telerik Reporting's report items (Telerik Reporting is served by no registry here):
-' only the types and members that the reports in src/ use. Processing/ renders them as text.
-Imports Telerik.Reporting.Drawing
-
+' only the types and members that the reports in src/ use. Processing.vb renders them as text.
 Namespace Telerik.Reporting
 
     Public Class ReportItemBase

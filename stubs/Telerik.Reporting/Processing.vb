@@ -3,9 +3,6 @@
 ' place of SQL Server, groups the rows and prints the report as text. It renders one format,
 ' "TXT": one line per printed section that holds text boxes, its text boxes left to right,
 ' tab-separated; a line holding a form feed between pages.
-Imports System.Configuration
-Imports System.Globalization
-
 Namespace Telerik.Reporting.Processing
 
     ''' <summary>A row of the data source, read by field name without regard to case.</summary>
