@@ -17,4 +17,4 @@ as_postgres() { runuser -u postgres -- psql -v ON_ERROR_STOP=1 -qtAc "$1"; }
     as_postgres "CREATE ROLE ralveza LOGIN PASSWORD 'ralveza'"
 [ "$(as_postgres "SELECT 1 FROM pg_database WHERE datname = 'ralveza'")" = 1 ] ||
     as_postgres "CREATE DATABASE ralveza OWNER ralveza"
-PGPASSWORD=ralveza psql -h localhost -U ralveza -d ralveza -v ON_ERROR_STOP=1 -q -f src/schema.sql
+PGPASSWORD=ralveza PGOPTIONS="-c client_min_messages=warning" psql -h localhost -U ralveza -d ralveza -v ON_ERROR_STOP=1 -q -f src/schema.sql

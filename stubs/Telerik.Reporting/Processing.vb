@@ -66,18 +66,15 @@ Namespace Telerik.Reporting.Processing
             Dim rows = ReadRows(CType(report.DataSource, SqlDataSource))
             pages = New List(Of List(Of String)) From {New List(Of String)}
             PrintGroups(0, rows)
-            PrintSection(Section(Of ReportFooterSection)(), ScopeOf(rows))
+            Print(Section(Of ReportFooterSection)(), ScopeOf(rows))
             If pages.Count > 1 AndAlso pages(pages.Count - 1).Count = 0 Then pages.RemoveAt(pages.Count - 1)
-            Dim body = pages
             Dim text As New System.Text.StringBuilder
-            For number = 1 To body.Count
-                pages = New List(Of List(Of String)) From {New List(Of String)}
-                Dim pageScope = New Scope With {.Rows = New List(Of DataItem), .PageNumber = number, .PageCount = body.Count, .Culture = report.Culture}
-                PrintSection(Section(Of PageHeaderSection)(), pageScope)
-                pages(0).AddRange(body(number - 1))
-                PrintSection(Section(Of PageFooterSection)(), pageScope)
+            For number = 1 To pages.Count
+                Dim pageScope = New Scope With {.Rows = New List(Of DataItem), .PageNumber = number, .PageCount = pages.Count, .Culture = report.Culture}
                 If number > 1 Then text.Append(ChrW(12)).Append(vbLf)
-                For Each line In pages(0)
+                Dim header = PrintLine(Section(Of PageHeaderSection)(), pageScope)
+                Dim footer = PrintLine(Section(Of PageFooterSection)(), pageScope)
+                For Each line In {header}.Concat(pages(number - 1)).Concat({footer}).Where(Function(l) l IsNot Nothing)
                     text.Append(line).Append(vbLf)
                 Next
             Next
@@ -116,7 +113,7 @@ Namespace Telerik.Reporting.Processing
         Private Sub PrintGroups(ByVal level As Integer, ByVal rows As List(Of DataItem))
             If level = report.Groups.Count Then
                 For Each row In rows
-                    PrintSection(Section(Of DetailSection)(), ScopeOf({row}))
+                    Print(Section(Of DetailSection)(), ScopeOf({row}))
                 Next
                 Return
             End If
@@ -130,34 +127,40 @@ Namespace Telerik.Reporting.Processing
                 parts(key).Add(row)
             Next
             For Each part In parts.Values
-                PrintSection(group.GroupHeader, ScopeOf(part))
+                Print(group.GroupHeader, ScopeOf(part))
                 PrintGroups(level + 1, part)
-                PrintSection(group.GroupFooter, ScopeOf(part))
+                Print(group.GroupFooter, ScopeOf(part))
             Next
         End Sub
 
-        ''' <summary>Prints a visible section as one line of its text boxes, raising each text box's
-        ''' ItemDataBound, then ends the page where the section asks for it.</summary>
-        Private Sub PrintSection(ByVal section As SectionBase, ByVal scope As Scope)
+        ''' <summary>Prints a visible section's line, then ends the page where the section asks for it.</summary>
+        Private Sub Print(ByVal section As SectionBase, ByVal scope As Scope)
             If section Is Nothing OrElse Not section.Visible Then Return
-            Dim boxes = section.Items.OfType(Of Telerik.Reporting.TextBox)().Where(Function(b) b.Visible).OrderBy(Function(b) b.Location.X.ToPoints()).ToList()
-            If boxes.Count > 0 Then
-                Dim cells As New List(Of String)
-                For Each box In boxes
-                    Dim processing As New TextBox With {.Value = Expression.Compile(box.Value)(scope), .DataObject = scope.Row}
-                    box.RaiseItemDataBound(processing)
-                    If processing.Value Is Nothing Then
-                        cells.Add("")
-                    ElseIf String.IsNullOrEmpty(box.Format) Then
-                        cells.Add(Convert.ToString(processing.Value, scope.Culture))
-                    Else
-                        cells.Add(String.Format(scope.Culture, box.Format, processing.Value))
-                    End If
-                Next
-                pages(pages.Count - 1).Add(String.Join(vbTab, cells))
-            End If
+            Dim line = PrintLine(section, scope)
+            If line IsNot Nothing Then pages(pages.Count - 1).Add(line)
             If section.PageBreak = PageBreak.After Then pages.Add(New List(Of String))
         End Sub
+
+        ''' <summary>A visible section's text boxes left to right, tab-separated, each raising its
+        ''' ItemDataBound; Nothing when the section is hidden or holds no text box.</summary>
+        Private Function PrintLine(ByVal section As SectionBase, ByVal scope As Scope) As String
+            If section Is Nothing OrElse Not section.Visible Then Return Nothing
+            Dim boxes = section.Items.OfType(Of Telerik.Reporting.TextBox)().Where(Function(b) b.Visible).OrderBy(Function(b) b.Location.X.ToPoints()).ToList()
+            If boxes.Count = 0 Then Return Nothing
+            Dim cells As New List(Of String)
+            For Each box In boxes
+                Dim processing As New TextBox With {.Value = Expression.Compile(box.Value)(scope), .DataObject = scope.Row}
+                box.RaiseItemDataBound(processing)
+                If processing.Value Is Nothing Then
+                    cells.Add("")
+                ElseIf String.IsNullOrEmpty(box.Format) Then
+                    cells.Add(Convert.ToString(processing.Value, scope.Culture))
+                Else
+                    cells.Add(String.Format(scope.Culture, box.Format, processing.Value))
+                End If
+            Next
+            Return String.Join(vbTab, cells)
+        End Function
     End Class
 
 End Namespace
