@@ -5,13 +5,15 @@
 set -e
 cd "$(dirname "$0")/.."
 if ! ls /usr/lib/postgresql/*/bin/postgres >/dev/null 2>&1; then
-    apt-get update
-    DEBIAN_FRONTEND=noninteractive apt-get install -y postgresql
+    apt-get update </dev/null
+    DEBIAN_FRONTEND=noninteractive apt-get install -y -o Dpkg::Options::=--force-confdef \
+        -o Dpkg::Options::=--force-confold postgresql </dev/null
 fi
 version=$(ls /usr/lib/postgresql | sort -V | tail -n 1)
 pg_lsclusters -h | grep -q "^$version main" || pg_createcluster "$version" main
 pg_ctlcluster "$version" main status >/dev/null 2>&1 || pg_ctlcluster "$version" main start
-until pg_isready -h localhost -q; do sleep 1; done
+for i in $(seq 60); do pg_isready -h localhost -q && break; sleep 1; done
+pg_isready -h localhost || { pg_lsclusters; tail -n 20 /var/log/postgresql/*.log; exit 1; }
 as_postgres() { runuser -u postgres -- psql -v ON_ERROR_STOP=1 -qtAc "$1"; }
 [ "$(as_postgres "SELECT 1 FROM pg_roles WHERE rolname = 'ralveza'")" = 1 ] ||
     as_postgres "CREATE ROLE ralveza LOGIN PASSWORD 'ralveza'"
