@@ -11,8 +11,13 @@ if ! ls /usr/lib/postgresql/*/bin/postgres >/dev/null 2>&1; then
 fi
 version=$(ls /usr/lib/postgresql | sort -V | tail -n 1)
 pg_lsclusters -h | grep -q "^$version main" || pg_createcluster "$version" main
-pg_ctlcluster "$version" main status >/dev/null 2>&1 || pg_ctlcluster "$version" main start
-for i in $(seq 60); do pg_isready -h localhost -q && break; sleep 1; done
+# A server killed without shutting down leaves its lock files behind, naming a process that may
+# linger a moment as a zombie: until it is gone, the status reads running and a start fails. Retry.
+for i in $(seq 60); do
+    pg_isready -h localhost -q && break
+    pg_ctlcluster "$version" main status >/dev/null 2>&1 || pg_ctlcluster "$version" main start || true
+    sleep 1
+done
 pg_isready -h localhost || { pg_lsclusters; tail -n 20 /var/log/postgresql/*.log; exit 1; }
 as_postgres() { runuser -u postgres -- psql -v ON_ERROR_STOP=1 -qtAc "$1"; }
 [ "$(as_postgres "SELECT 1 FROM pg_roles WHERE rolname = 'ralveza'")" = 1 ] ||
