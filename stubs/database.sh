@@ -18,7 +18,7 @@ for i in $(seq 60); do
     pg_ctlcluster "$version" main status >/dev/null 2>&1 || pg_ctlcluster "$version" main start || true
     sleep 1
 done
-pg_isready -h localhost || { pg_lsclusters; tail -n 20 /var/log/postgresql/*.log; exit 1; }
+pg_isready -h localhost -q || { pg_lsclusters; tail -n 20 /var/log/postgresql/*.log; exit 1; }
 as_postgres() { runuser -u postgres -- psql -v ON_ERROR_STOP=1 -qtAc "$1"; }
 [ "$(as_postgres "SELECT 1 FROM pg_roles WHERE rolname = 'ralveza'")" = 1 ] ||
     as_postgres "CREATE ROLE ralveza LOGIN PASSWORD 'ralveza'"
