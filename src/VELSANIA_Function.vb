@@ -13,8 +13,10 @@ Public Class VELSANIA_Function
         End Get
     End Property
 
-    Public Function GET_DatePrint() As Date
-        Return Now
+    ''' <summary>The print time as text, since the reports put it in TxtDatePrint's Value, where the
+    ''' designers' Format no longer applies: in that Format and the reports' en-US culture.</summary>
+    Public Function GET_DatePrint() As String
+        Return Now.ToString("dd/MMM/yyyy HH:mm:ss", New System.Globalization.CultureInfo("en-US"))
     End Function
 
     ''' <summary>The text of a label in ShowLang, from the configuration's appSettings key

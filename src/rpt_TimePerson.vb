@@ -34,6 +34,7 @@ Partial Public Class rpt_TimePerson
         End If
         ''check group new page
         If GroupCm1_NewPageAfter = True Then
+            groupFooterSection.Visible = True ' The designer hides it, and a hidden section breaks no page.
             groupFooterSection.PageBreak = Telerik.Reporting.PageBreak.After
         End If
         ''---------set group

@@ -33,6 +33,7 @@ Partial Public Class rpt_TimePerson2
         End If
 
         If GroupCm1_NewPageAfter = True Then
+            Me.groupFooterSection.Visible = True ' The designer hides it, and a hidden section breaks no page.
             Me.groupFooterSection.PageBreak = PageBreak.After
         End If
 

@@ -17,7 +17,7 @@ Public Class DataTimeTests
         Assert.Equal("P1	KP1	ชื่อP1  สกุล	07:58	I	Finger	M1	Gate", lines(2))
         Assert.Equal("02/02/2015", lines(3))
         Assert.Equal("P2	KP2	ชื่อP2  สกุล	17:05	I	Face	M1	Gate", lines(4))
-        Assert.EndsWith(vbTab & "1/1", lines(5))
+        Assert.Matches("^\d\d/[A-Z][a-z]{2}/\d{4} \d\d:\d\d:\d\d\t1/1$", lines(5))
     End Sub
 
     <Fact>

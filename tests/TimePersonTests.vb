@@ -44,6 +44,20 @@ Public Class TimePersonTests
     End Sub
 
     <Theory>
+    <InlineData(GetType(RalveZa.rpt_TimePerson))>
+    <InlineData(GetType(RalveZa.rpt_TimePerson2))>
+    Public Sub NewPageAfterEachUnit(ByVal type As Type)
+        AddPerson("P2", "Unit B")
+        AddPunch("P2", "2015-02-01 08:00:00")
+        Dim r As Object = Activator.CreateInstance(type)
+        r.GroupNameTree = "=Fields.Cmb1NameT"
+        r.GroupCm1_NewPageAfter = True
+        Dim lines = Render(r)
+        Assert.Equal(2, lines.Count(Function(l) l.StartsWith("รายงานข้อมูลดิบ")))
+        Assert.Equal("Unit B", lines(Array.IndexOf(lines, vbFormFeed) + 2))
+    End Sub
+
+    <Theory>
     <InlineData(GetType(RalveZa.rpt_TimePerson), 2)>
     <InlineData(GetType(RalveZa.rpt_TimePerson2), 3)>
     Public Sub EnglishLabelsAndNames(ByVal type As Type, ByVal person As Integer)
