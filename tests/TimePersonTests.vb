@@ -43,6 +43,14 @@ Public Class TimePersonTests
         Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) "08:0" & i & ":3" & i), times)
     End Sub
 
+    <Fact>
+    Public Sub TimePersonListsPersonsOfAUnitByCode()
+        AddPerson("P0", "Unit A", "Shift 9")
+        AddPunch("P0", "2015-02-01 08:00:00")
+        Dim persons = Report(GetType(RalveZa.rpt_TimePerson), "T", 0).Where(Function(l) l.StartsWith("P"))
+        Assert.Equal({"P0", "P1"}, persons.Select(Function(l) l.Split(vbTab)(0)))
+    End Sub
+
     <Theory>
     <InlineData(GetType(RalveZa.rpt_TimePerson))>
     <InlineData(GetType(RalveZa.rpt_TimePerson2))>
