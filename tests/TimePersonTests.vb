@@ -9,9 +9,10 @@ Public Class TimePersonTests
         AddPunch("P1", "2015-02-02 07:58:12")
     End Sub
 
-    Private Shared Function Report(ByVal type As Type, ByVal lang As String, ByVal ckCase As Integer) As String()
+    Private Shared Function Report(ByVal type As Type, ByVal lang As String, ByVal ckCase As Integer, Optional ByVal newPageAfter As Boolean = False) As String()
         Dim r As Object = Activator.CreateInstance(type)
         r.GroupNameTree = "=Fields.Cmb1NameT"
+        r.GroupCm1_NewPageAfter = newPageAfter
         r.ShowTxtReport = "Feb"
         r.ckCase = ckCase
         r.ConfigReport.ShowLang = lang
@@ -57,10 +58,7 @@ Public Class TimePersonTests
     Public Sub NewPageAfterEachUnit(ByVal type As Type)
         AddPerson("P2", "Unit B")
         AddPunch("P2", "2015-02-01 08:00:00")
-        Dim r As Object = Activator.CreateInstance(type)
-        r.GroupNameTree = "=Fields.Cmb1NameT"
-        r.GroupCm1_NewPageAfter = True
-        Dim lines = Render(r)
+        Dim lines = Report(type, "T", 0, True)
         Assert.Equal(2, lines.Count(Function(l) l.StartsWith("รายงานข้อมูลดิบ")))
         Assert.Equal("Unit B", lines(Array.IndexOf(lines, vbFormFeed) + 2))
     End Sub
