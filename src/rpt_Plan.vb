@@ -51,7 +51,7 @@ Partial Public Class rpt_Plan
 
     End Sub
 
-    Private Sub rpt_Person_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_Plan_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Me.ItemDataBinding
         ShowGroupReport()
         Me.TxtDatePrint.Value = ConfigReport.GET_DatePrint
         ' Must run before Lang, which replaces this title whenever ShowLang is not "T".

@@ -75,7 +75,7 @@ Partial Public Class rpt_TimePerson
     ''' Runs before the report binds to data, so the connection string and every public field set by
     ''' the caller take effect before the query runs.
     ''' </summary>
-    Private Sub rpt_Person_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_TimePerson_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Me.ItemDataBinding
         Me.DataSource.ConnectionString = ConfigReport.SQL_Connection
         ShowGroupReport()
         ''Show Date Time Printing

@@ -68,7 +68,7 @@ Partial Public Class rpt_TimePerson2
         End If
     End Sub
  
-    Private Sub rpt_Person_ItemDataBinding(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ItemDataBinding
+    Private Sub rpt_TimePerson2_ItemDataBinding(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ItemDataBinding
         Me.DataSource.ConnectionString = ConfigReport.SQL_Connection ' จะถูกเเก้ไขตามการใช้งาน เมื่อส่งไปตรงเเหน่งใด จะกลายเป็นแหน่งนั้น
         ShowGroupReport()
         TxtDatePrint.Value = ConfigReport.GET_DatePrint()
